@@ -1,0 +1,235 @@
+Module print
+    Private Sub pd_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+
+        Dim MyPMarginX As Integer
+        Dim MyMTop As Integer
+        Dim MyMg As Integer
+        Dim MyMbot As Integer
+        Dim DervLine As Integer
+        Dim bg As Integer
+        Dim x As Integer
+        Dim i As Integer
+        Dim ii As Integer
+
+        ' Only the left and top margins position the codes. The right and bottom margins are
+        ' already taken out of px and py.
+        MyPMarginX = WindowsApplication.Main.txt_PRN_ML.Text
+        MyMTop = WindowsApplication.Main.txt_PRN_MT.Text
+        MyMg = WindowsApplication.Main.txt_PRN_MR.Text
+        MyMbot = WindowsApplication.Main.txt_PRN_MB.Text
+
+        If WindowsApplication.Main.listQR.Items.Count = 0 Then
+            Exit Sub
+        End If
+
+        If StartIndex >= WindowsApplication.Main.listQR.Items.Count Then
+            Exit Sub
+        End If
+
+        Dim PrintX As Integer = 0
+        Dim PrintY As Integer = 0
+
+        'y方向のすう
+        DervLine = Int(px / (QR_Width + QR_SendX)) : bg = Int(py / (QR_Height + QR_SendY))
+
+        ' If not even one code fits across or down, nothing is drawn.
+        If DervLine < 1 Or bg < 1 Then
+            Exit Sub
+        End If
+        cntDraw = DervLine * bg
+
+        printEndIndex = printStartIndex + cntDraw
+
+        'QRCODE
+        For ii = printStartIndex To printEndIndex - 1
+
+            ' The last page may be partly filled, so drawing stops at the end of the list.
+            If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
+
+            ' Codes fill down each column before moving right. The row is the index within the
+            ' page Mod bg, and the column is the index divided by bg. With bg = 4, the sixth code
+            ' on a page goes in row 1, column 1.
+            PrintY = CType(((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY, Single)
+            PrintX = Int((ii - printStartIndex) / bg) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / bg) * QR_SendX
+
+            If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
+
+            bc1.WriteBar(WindowsApplication.Main.listQR.Items(ii), PrintX, PrintY, QR_Width, QR_Height, e.Graphics)
+
+        Next
+
+        'QRCODE
+        '文字
+
+        If WindowsApplication.Main.chkDrawTxt.Checked Then
+            For ii = printStartIndex To printEndIndex - 1
+                If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
+                PrintY = CType(((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY, Single)
+                PrintX = Int((ii - printStartIndex) / bg) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / bg) * QR_SendX
+                If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
+
+                If WindowsApplication.Main.chkOP4.Checked Then
+                    ' Lines under a code are spaced by the font size plus 2.
+                    SendText = CType(MyFont1.Size + 2.0F, Single)
+
+                    If WindowsApplication.Main.rdEnter1.Checked Then
+                        Dim EnterTxt As String = ""
+                        Dim EnterTxt2 As String = ""
+
+                        Dim Sourcepoint1 As Integer = 0
+                        Dim Sourcepoint2 As Integer
+                        Dim modLen As Integer = 0
+                        Dim modPoint As Integer = 0
+
+
+                        EnterTxt = WindowsApplication.Main.listQR.Items.Item(ii)
+                        Sourcepoint2 = CType(Int(WindowsApplication.Main.txtEnterLen.Text), Integer)
+
+                        ' Line count is the length divided by the wrap length, rounded up. For a
+                        ' 10-character text wrapped at 4, that gives 3 lines and a remainder of 2.
+                        ' The last line then takes the remainder, or a full chunk when the
+                        ' remainder is 0.
+                        Sourcepoint1 = Math.Ceiling(Len(EnterTxt) / Sourcepoint2)
+                        modPoint = Len(EnterTxt) Mod Sourcepoint2
+
+                        For i = 0 To Sourcepoint1 - 1
+                            If i = Sourcepoint1 - 1 Then
+
+                                If modPoint = 0 Then
+                                    EnterTxt2 = EnterTxt.Substring(modLen, Sourcepoint2)
+                                Else
+                                    EnterTxt2 = EnterTxt.Substring(modLen, modPoint)
+                                End If
+
+                            Else
+                                EnterTxt2 = EnterTxt.Substring(modLen, Sourcepoint2)
+                            End If
+                            e.Graphics.DrawString(EnterTxt2, MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY + (i * SendText))
+                            modLen = modLen + Sourcepoint2
+                        Next
+
+                    ElseIf WindowsApplication.Main.rdEnter2.Checked Then
+
+                        Dim EnterTxt As String = ""
+                        Dim EnterTxt2() As String
+
+                        ' Each piece between separators is drawn on its own line.
+                        EnterTxt2 = Split(WindowsApplication.Main.listQR.Items.Item(ii), WindowsApplication.Main.txtEnterFont.Text)
+                        For i = 0 To UBound(EnterTxt2, 1)
+                            EnterTxt = EnterTxt2(i)
+                            e.Graphics.DrawString(EnterTxt, MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY + (i * SendText))
+
+                        Next
+
+
+                    End If
+                Else
+
+
+                    ' Without wrapping, the whole text goes on one line and can run past the cell.
+                    e.Graphics.DrawString(WindowsApplication.Main.listQR.Items(ii), MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY)
+
+                End If
+            Next
+
+        End If
+
+        WindowsApplication.Main.txtPgae.Text = (EndIndex / cntDraw) & "/" & x
+
+        ' The back button is off on the first page.
+        If EndIndex / cntDraw = 1 Then
+            WindowsApplication.Main.btnRetQR.Enabled = False
+        Else
+            WindowsApplication.Main.btnRetQR.Enabled = True
+        End If
+
+        If EndIndex / cntDraw = x Then
+            WindowsApplication.Main.btnNextQR.Enabled = False
+        Else
+            WindowsApplication.Main.btnNextQR.Enabled = True
+        End If
+
+    End Sub
+
+    Public Sub Print_Go(ByVal e As String)
+
+        ' px, py and printStartIndex are shared with pd_PrintPage and must be set before any print
+        ' or preview starts.
+        Dim pd As New Printing.PrintDocument
+        Dim Dervline As Integer
+        Dim bg As Integer
+        Dim pageCount As Integer
+        AddHandler pd.PrintPage, AddressOf pd_PrintPage
+        pd.DefaultPageSettings.PaperSize = CType(WindowsApplication.Main.cmb_Psize.SelectedItem, System.Drawing.Printing.PaperSize)
+        pd.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(WindowsApplication.Main.txt_PRN_ML.Text, WindowsApplication.Main.txt_PRN_MR.Text, WindowsApplication.Main.txt_PRN_MT.Text, WindowsApplication.Main.txt_PRN_MB.Text)
+        pd.DefaultPageSettings.Landscape = Not pd.DefaultPageSettings.Landscape
+
+        '設定とプリンタを参照
+        '印刷方向を値としていれる
+        If WindowsApplication.Main.op_PRN_Ptate.Checked Then
+            pd.DefaultPageSettings.Landscape = False
+        Else
+            pd.DefaultPageSettings.Landscape = True
+        End If
+
+        ' Adding one gap back makes the last column not need a trailing gap. With width 800,
+        ' margins 50 and 50, gap 20 and code width 100, 720 / 120 gives 6 columns instead of 5.
+        px = pd.DefaultPageSettings.PaperSize.Width - pd.DefaultPageSettings.Margins.Left - pd.DefaultPageSettings.Margins.Right + QR_SendX
+        'Y方向
+        py = pd.DefaultPageSettings.PaperSize.Height - pd.DefaultPageSettings.Margins.Top - pd.DefaultPageSettings.Margins.Bottom + QR_SendY
+        '記録紙の方向を設定
+
+        If pd.DefaultPageSettings.Landscape Then '横書きの場合
+            ' In landscape the paper's width and height swap, so the usable extents swap too.
+            py = pd.DefaultPageSettings.PaperSize.Width - pd.DefaultPageSettings.Margins.Left - pd.DefaultPageSettings.Margins.Right + QR_SendX
+            px = pd.DefaultPageSettings.PaperSize.Height - pd.DefaultPageSettings.Margins.Top - pd.DefaultPageSettings.Margins.Bottom + QR_SendY
+        End If
+        'x方向のすう
+        Dervline = Int(px / (QR_Width + QR_SendX)) : bg = Int(py / (QR_Height + QR_SendY))
+        If Dervline < 1 Or bg < 1 Then
+            Exit Sub
+        End If
+
+        ' Pages are rounded up so a partly filled last page still prints. For example, 25 codes at
+        ' 12 per page give 3 pages.
+        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / CInt((Dervline * bg)))
+
+        If e = "PRINT" Then
+            Dim i As Integer
+            'キュー印刷
+
+            printStartIndex = 0
+
+
+            ' The page handler never sets HasMorePages, so each Print call yields one page,
+            ' starting at printStartIndex.
+            For i = 0 To pageCount - 1
+                pd.Print()
+                'スタート
+                printStartIndex = printStartIndex + (CInt(Dervline) * CInt(bg))
+
+            Next i
+
+        ElseIf e = "PREVIEW" Then
+            Dim pp As System.Windows.Forms.PrintPreviewDialog
+
+            'プレビュー
+            pp = New PrintPreviewDialog
+
+            ' Preview always starts from the first item in the list.
+            printStartIndex = 0
+
+            pp.Document = pd 'PrintDocumentの設定
+
+            pp.ShowDialog() 'ダイアログボックスを表示
+
+            pp.Close() 'PrintPreviewDialogを閉じる
+
+        End If
+
+        '解放する
+        pd.Dispose()
+
+    End Sub
+
+End Module
