@@ -49,7 +49,12 @@ Module Ui
 
     ''' <summary>Presses a key in a control, through its KeyDown event.</summary>
     Sub Press(ByVal c As Control, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+        Raise(c, "OnKeyDown", New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>Raises a control's event through its On method, as a user's action does.</summary>
+    Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>What picQR shows now.</summary>
