@@ -151,8 +151,7 @@ Public Class Main
 
         If sender Is btn_RivEn Then
             If listQR.SelectedIndex < 0 Then Exit Sub
-            listQR.Items.Insert(listQR.SelectedIndex, txtRiv.Text)
-            listQR.Items.RemoveAt(listQR.SelectedIndex)
+            listQR.Items(listQR.SelectedIndex) = txtRiv.Text
         ElseIf sender Is btn_RivIn Then
             If listQR.SelectedIndex < 0 Then Exit Sub
             listQR.Items.Insert(listQR.SelectedIndex, txtRiv.Text)
@@ -177,8 +176,7 @@ Public Class Main
         ElseIf sender Is btnRivPart Then
             '選択された部分を修正
             If listRivision.SelectedIndex < 0 Then Exit Sub
-            listRivision.Items.Insert(listRivision.SelectedIndex, txtRivision1.Text)
-            listRivision.Items.RemoveAt(listRivision.SelectedIndex)
+            listRivision.Items(listRivision.SelectedIndex) = txtRivision1.Text
 
         ElseIf sender Is btnRivision1 Then
             If listQR.SelectedIndex < 0 Then Exit Sub
@@ -191,8 +189,7 @@ Public Class Main
             ' Trims every trailing comma, so empty fields at the end are dropped. Fields "a" and
             ' "" rebuild as "a".
             sItem = sItem.TrimEnd(",")
-            listQR.Items.Insert(listQR.SelectedIndex, sItem)
-            listQR.Items.RemoveAt(listQR.SelectedIndex)
+            listQR.Items(listQR.SelectedIndex) = sItem
 
         ElseIf sender Is btnRivision2 Then
             If listRivision.SelectedIndex < 0 Then Exit Sub
