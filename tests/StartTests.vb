@@ -33,4 +33,25 @@ Public Class StartTests
         Assert.Equal("品番A-100,ねじ", Decode(Picture(f), cell))
     End Sub
 
+    <Fact>
+    Public Sub ExitClosesTheWindowOnlyOnYes()
+        OnNewThread(Sub()
+                        Dim f As Main = Nothing
+                        Dim openAfterNo As Boolean
+                        AddHandler Application.Idle, Sub()
+                                                         If f Is Nothing AndAlso Global.WindowsApplication.My.MyProject.Forms.Main.Visible Then
+                                                             f = Global.WindowsApplication.My.MyProject.Forms.Main
+                                                             Answer("No")
+                                                             f.btnEnd.PerformClick()
+                                                             openAfterNo = f.Visible
+                                                             Answer("Yes")
+                                                             f.btnEnd.PerformClick()
+                                                         End If
+                                                     End Sub
+                        Global.WindowsApplication.My.MyProject.Application.Run(New String() {})
+                        Assert.True(openAfterNo)
+                        Assert.True(f.IsDisposed)
+                    End Sub)
+    End Sub
+
 End Class

@@ -33,9 +33,13 @@ Module Ui
         t.Start()
     End Sub
 
-    ''' <summary>Answers the next dialog by clicking its button with that text.</summary>
-    Sub Answer(ByVal button As String)
-        WhenDialog(Sub(d) Find(Of Button)(d, Function(b) b.Text = button).PerformClick())
+    ''' <summary>Answers the next dialog by clicking its button with that text, after arming
+    ''' what answers the dialog that follows it.</summary>
+    Sub Answer(ByVal button As String, Optional ByVal thenAnswer As Action = Nothing)
+        WhenDialog(Sub(d)
+                       If thenAnswer IsNot Nothing Then thenAnswer()
+                       Find(Of Button)(d, Function(b) b.Text = button).PerformClick()
+                   End Sub)
     End Sub
 
     Function Find(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
@@ -47,6 +51,16 @@ Module Ui
         Return Nothing
     End Function
 
+    ''' <summary>Clears the list and puts those entries in it.</summary>
+    Sub Fill(ByVal f As Main, ByVal ParamArray entries As String())
+        f.listQR.Items.Clear()
+        f.listQR.Items.AddRange(entries)
+    End Sub
+
+    Function Entries(ByVal f As Main) As String()
+        Return f.listQR.Items.Cast(Of String)().ToArray()
+    End Function
+
     ''' <summary>Presses a key in a control, through its KeyDown event.</summary>
     Sub Press(ByVal c As Control, ByVal key As Keys)
         Raise(c, "OnKeyDown", New KeyEventArgs(key))
@@ -54,7 +68,7 @@ Module Ui
 
     ''' <summary>Raises a control's event through its On method, as a user's action does.</summary>
     Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>What picQR shows now.</summary>
