@@ -152,9 +152,11 @@ Public Class Main
         If sender Is btn_RivEn Then
             If listQR.SelectedIndex < 0 Then Exit Sub
             listQR.Items(listQR.SelectedIndex) = txtRiv.Text
+            Call CountQR_Draw()
         ElseIf sender Is btn_RivIn Then
             If listQR.SelectedIndex < 0 Then Exit Sub
             listQR.Items.Insert(listQR.SelectedIndex, txtRiv.Text)
+            Call CountQR_Draw()
         ElseIf sender Is btn_RivCl Then
             grpRiv.Visible = False
         ElseIf sender Is listQR Then
@@ -190,6 +192,7 @@ Public Class Main
             ' "" rebuild as "a".
             sItem = sItem.TrimEnd(",")
             listQR.Items(listQR.SelectedIndex) = sItem
+            Call CountQR_Draw()
 
         ElseIf sender Is btnRivision2 Then
             If listRivision.SelectedIndex < 0 Then Exit Sub
@@ -217,6 +220,7 @@ Public Class Main
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "エラー")
             End Try
+            Call CountQR_Draw()
 
         End If
 

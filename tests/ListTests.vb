@@ -79,8 +79,13 @@ Public Class ListTests
         f.txtRivision1.Text = "B"
         f.btnRivPart.PerformClick()
         Assert.Equal({"a", "B", "c"}, f.listRivision.Items.Cast(Of String)())
+        Dim repainted As Boolean = False
+        Dim onPaint As PaintEventHandler = Sub() repainted = True
+        AddHandler f.picQR.Paint, onPaint
         f.btnRivision1.PerformClick()
+        RemoveHandler f.picQR.Paint, onPaint
         Assert.Equal({"a,B,c", "d,e,f"}, Entries(f))
+        Assert.True(repainted)
         f.listRivision.SelectedIndex = 1
         f.btnRivision2.PerformClick()
         Assert.Equal({"a,B,c", "d,B,f"}, Entries(f))
@@ -121,6 +126,7 @@ Public Class ListTests
         f.txtRiv.Text = "x"
         f.btn_RivIn.PerformClick()
         Assert.Equal({"x", "a", "B"}, Entries(f))
+        Assert.Equal("件数：3件", f.lbQRcount.Text)
         f.btn_RivCl.PerformClick()
         Assert.False(f.grpRiv.Visible)
     End Sub
