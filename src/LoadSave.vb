@@ -26,12 +26,12 @@ Module LoadSave
             Try
                 ' False overwrites any existing file. Encoding.Default matches the encoding
                 ' Load_QRList reads with.
-                Dim sw As New StreamWriter(fileName, False, Encoding.Default)
+                Using sw As New StreamWriter(fileName, False, Encoding.Default)
                 For Each QR_List In Main.listQR.Items
                     sw.WriteLine(QR_List)
                 Next
 
-                sw.Close()
+                End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "エラー")
             End Try
@@ -57,7 +57,7 @@ Module LoadSave
             Main.lbFileName.Text = "ファイル名：" & System.IO.Path.GetFileName(fileName)
 
             Try
-                Dim rdr As New System.IO.StreamReader(fileName, Encoding.Default)
+                Using rdr As New System.IO.StreamReader(fileName, Encoding.Default)
                 Do
                     QR_List = rdr.ReadLine
                     If QR_List Is Nothing Then Exit Do
@@ -68,7 +68,7 @@ Module LoadSave
                     End If
                 Loop
 
-                rdr.Close()
+                End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "エラー")
             End Try
@@ -87,7 +87,7 @@ Module LoadSave
         Dim inifile As String = crntDir & "\cnf\表示設定.ini"
 
         Try
-            Dim rdr As New System.IO.StreamReader(inifile, Encoding.Default)
+            Using rdr As New System.IO.StreamReader(inifile, Encoding.Default)
             Do
                 buf = rdr.ReadLine()
                 bufs = Split(buf, ",")
@@ -122,7 +122,7 @@ Module LoadSave
 
             Loop
 
-            rdr.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー")
         End Try
@@ -134,7 +134,7 @@ Module LoadSave
     Public Sub Save_Config()
         Dim inifile As String = crntDir & "\cnf\表示設定.ini"
         Try
-            Dim sw As New StreamWriter(inifile, False, Encoding.Default)
+            Using sw As New StreamWriter(inifile, False, Encoding.Default)
             ' ファイルにテキストを書き込む
             sw.WriteLine("QR大きさ横," & QR_Width)
             sw.WriteLine("QR大きさ縦," & QR_Height)
@@ -145,7 +145,7 @@ Module LoadSave
             sw.WriteLine("テキスト補正横," & PosTxtX)
             sw.WriteLine("テキスト補正縦," & PosTxtY)
 
-            sw.Close()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー")
@@ -162,7 +162,7 @@ Module LoadSave
         Dim bufs() As String
         Dim inifile As String = crntDir & "\cnf\印刷設定.ini"
 
-        Dim rdr As New System.IO.StreamReader(inifile, Encoding.Default)
+        Using rdr As New System.IO.StreamReader(inifile, Encoding.Default)
         Do
             buf = rdr.ReadLine()
             bufs = Split(buf, ",")
@@ -184,21 +184,21 @@ Module LoadSave
 
         Loop
 
-        rdr.Close()
+        End Using
 
     End Sub
 
     Public Sub Save_Print()             '印刷設定保存
         Dim inifile As String = crntDir & "\cnf\印刷設定.ini"
         Try
-            Dim sw As New StreamWriter(inifile, False, Encoding.Default)
+            Using sw As New StreamWriter(inifile, False, Encoding.Default)
             ' ファイルにテキストを書き込む
             sw.WriteLine("左余白," & Main.txt_PRN_ML.Text)
             sw.WriteLine("右余白," & Main.txt_PRN_MR.Text)
             sw.WriteLine("上余白," & Main.txt_PRN_MT.Text)
             sw.WriteLine("下余白," & Main.txt_PRN_MB.Text)
 
-            sw.Close()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー")
@@ -213,7 +213,7 @@ Module LoadSave
     Public Sub Save_Ippan()             '一般設定保存
         Dim inifile As String = crntDir & "\cnf\一般設定.ini"
         Try
-            Dim sw As New StreamWriter(inifile, False, Encoding.Default)
+            Using sw As New StreamWriter(inifile, False, Encoding.Default)
             ' ファイルにテキストを書き込む
             sw.WriteLine("重複ブロック," & Main.chkOP1.Checked)
             sw.WriteLine("先頭追加," & Main.chkOP2.Checked)
@@ -240,7 +240,7 @@ Module LoadSave
             sw.WriteLine("文字列折り返し条件," & Main.rdEnter2.Checked)
 
 
-            sw.Close()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー")
@@ -257,7 +257,7 @@ Module LoadSave
         Dim bufs() As String
         Dim inifile As String = crntDir & "\cnf\一般設定.ini"
 
-        Dim rdr As New System.IO.StreamReader(inifile, Encoding.Default)
+        Using rdr As New System.IO.StreamReader(inifile, Encoding.Default)
         Do
             buf = rdr.ReadLine()
             bufs = Split(buf, ",")
@@ -342,7 +342,7 @@ Module LoadSave
 
         Loop
 
-        rdr.Close()
+        End Using
         ' Int truncates, for example "150.7" gives 150. This runs after the file is closed, so a
         ' non-numeric box throws here.
         Main.trOP.Minimum = Int(Main.txtOP11.Text)

@@ -462,6 +462,7 @@ Public Class Main
             PosTxtY = trOP.Value
         ElseIf rdFontSize.Checked Then
             strFontSize = Single.Parse(trOP.Value)
+            MyFont1.Dispose()
             MyFont1 = New Font(strFont, strFontSize, strFontStyle)
         End If
         lbSel.Text = "値：" & trOP.Value

@@ -36,9 +36,10 @@ Module print
         If DervLine < 1 Or bg < 1 Then
             Exit Sub
         End If
-        cntDraw = DervLine * bg
+        printCntPage = DervLine * bg
+        x = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / printCntPage)
 
-        printEndIndex = printStartIndex + cntDraw
+        printEndIndex = printStartIndex + printCntPage
 
         'QRCODE
         For ii = printStartIndex To printEndIndex - 1
@@ -134,16 +135,16 @@ Module print
 
         End If
 
-        WindowsApplication.Main.txtPgae.Text = (EndIndex / cntDraw) & "/" & x
+        WindowsApplication.Main.txtPgae.Text = (printEndIndex / printCntPage) & "/" & x
 
         ' The back button is off on the first page.
-        If EndIndex / cntDraw = 1 Then
+        If printEndIndex / printCntPage = 1 Then
             WindowsApplication.Main.btnRetQR.Enabled = False
         Else
             WindowsApplication.Main.btnRetQR.Enabled = True
         End If
 
-        If EndIndex / cntDraw = x Then
+        If printEndIndex / printCntPage = x Then
             WindowsApplication.Main.btnNextQR.Enabled = False
         Else
             WindowsApplication.Main.btnNextQR.Enabled = True
@@ -181,8 +182,8 @@ Module print
 
         If pd.DefaultPageSettings.Landscape Then '横書きの場合
             ' In landscape the paper's width and height swap, so the usable extents swap too.
-            py = pd.DefaultPageSettings.PaperSize.Width - pd.DefaultPageSettings.Margins.Left - pd.DefaultPageSettings.Margins.Right + QR_SendX
-            px = pd.DefaultPageSettings.PaperSize.Height - pd.DefaultPageSettings.Margins.Top - pd.DefaultPageSettings.Margins.Bottom + QR_SendY
+            py = pd.DefaultPageSettings.PaperSize.Width - pd.DefaultPageSettings.Margins.Top - pd.DefaultPageSettings.Margins.Bottom + QR_SendY
+            px = pd.DefaultPageSettings.PaperSize.Height - pd.DefaultPageSettings.Margins.Left - pd.DefaultPageSettings.Margins.Right + QR_SendX
         End If
         'x方向のすう
         Dervline = Int(px / (QR_Width + QR_SendX)) : bg = Int(py / (QR_Height + QR_SendY))
@@ -224,6 +225,7 @@ Module print
             pp.ShowDialog() 'ダイアログボックスを表示
 
             pp.Close() 'PrintPreviewDialogを閉じる
+            pp.Dispose()
 
         End If
 

@@ -48,6 +48,8 @@ Public Class PrintTests
         f.listQR.Items.Clear()
         Dim entries = Enumerable.Range(1, 11).Select(Function(i) "部品" & i).ToArray()
         f.listQR.Items.AddRange(entries)
+        Picture(f)
+        Dim perScreen = cntDraw
         Directory.CreateDirectory(PdfDir)
         Dim before = Directory.GetFiles(PdfDir, "*.pdf")
         f.chkDrawTxt.Checked = False
@@ -65,6 +67,10 @@ Public Class PrintTests
         Loop
         Threading.Thread.Sleep(1000)
         Assert.Equal(2, jobs.Length)
+        ' The page box shows the last page printed; the screen keeps its own page size.
+        Assert.Equal("2/2", f.txtPgae.Text)
+        Assert.False(f.btnNextQR.Enabled)
+        Assert.Equal(perScreen, cntDraw)
 
         ' 387 x 750 hundredths of an inch are 278 x 540 points.
         Assert.All(jobs, Sub(j) Assert.Contains("278 x 540 pts", PdfInfo(j)))
