@@ -14,10 +14,7 @@ Module LoadSave
         End If
 
         Main.SaveFileDialog1.Filter = "QRデータ(*.txt)|*.txt"
-        Dim btn As DialogResult
-
-        btn = (Main.SaveFileDialog1.ShowDialog)
-        If btn = DialogResult.OK Then
+        If Main.SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim fileName As String = Main.SaveFileDialog1.FileName
 
             ' Set before the write, so the label shows the new name even if writing fails.
@@ -49,10 +46,7 @@ Module LoadSave
         End If
 
         Main.OpenFileDialog1.Filter = "お気に入りファイル(*.txt;*.csv)|*.txt;*.csv|すべてのファイル(*.*)|*.*"
-        Dim btn As DialogResult
-
-        btn = (Main.OpenFileDialog1.ShowDialog)
-        If btn = DialogResult.OK Then
+        If Main.OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim fileName As String = Main.OpenFileDialog1.FileName
             Main.lbFileName.Text = "ファイル名：" & System.IO.Path.GetFileName(fileName)
 
@@ -90,7 +84,6 @@ Module LoadSave
             Using rdr As New System.IO.StreamReader(inifile, Encoding.Default)
             Do
                 buf = rdr.ReadLine()
-                bufs = Split(buf, ",")
                 ' ReadLine returns Nothing at end of file, which ends the loop.
                 If buf Is Nothing Then Exit Do
 
@@ -165,7 +158,6 @@ Module LoadSave
         Using rdr As New System.IO.StreamReader(inifile, Encoding.Default)
         Do
             buf = rdr.ReadLine()
-            bufs = Split(buf, ",")
             If buf Is Nothing Then Exit Do
 
             bufs = Split(buf, ",")
@@ -260,7 +252,6 @@ Module LoadSave
         Using rdr As New System.IO.StreamReader(inifile, Encoding.Default)
         Do
             buf = rdr.ReadLine()
-            bufs = Split(buf, ",")
             If buf Is Nothing Then Exit Do
 
             bufs = Split(buf, ",")

@@ -267,7 +267,6 @@ Public Class Main
             ' lands in row 2, column 1.
             TopPosi = ((i - StartIndex) Mod cntY) * QR_Height + mgnPicY + ((i - StartIndex) Mod cntY) * QR_SendY
             LeftPosi = Int((i - StartIndex) / cntY) * QR_Width + mgnPicX + Int((i - StartIndex) / cntY) * QR_SendX
-            If i = listQR.Items.Count Then Exit For
             bc1.WriteBar(listQR.Items(i), LeftPosi, TopPosi, QR_Width, QR_Height, e.Graphics)
         Next
 
@@ -277,7 +276,6 @@ Public Class Main
                 If i = listQR.Items.Count Then Exit For
                 TopPosi = ((i - StartIndex) Mod cntY) * QR_Height + mgnPicY + ((i - StartIndex) Mod cntY) * QR_SendY
                 LeftPosi = Int((i - StartIndex) / cntY) * QR_Width + mgnPicX + Int((i - StartIndex) / cntY) * QR_SendX
-                If i = listQR.Items.Count Then Exit For
                 If chkOP4.Checked Then
                     '折り返し仕様で表示
                     SendText = MyFont1.Size + 2
@@ -461,7 +459,7 @@ Public Class Main
         ElseIf rdTxtY.Checked Then
             PosTxtY = trOP.Value
         ElseIf rdFontSize.Checked Then
-            strFontSize = Single.Parse(trOP.Value)
+            strFontSize = trOP.Value
             MyFont1.Dispose()
             MyFont1 = New Font(strFont, strFontSize, strFontStyle)
         End If

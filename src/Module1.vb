@@ -1,6 +1,3 @@
-Imports System.drawing.drawing2d
-
-
 Module Module1
     Public bc1 As New DotNetBarcode(DotNetBarcode.Types.QRCode)
 

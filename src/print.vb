@@ -50,10 +50,8 @@ Module print
             ' Codes fill down each column before moving right. The row is the index within the
             ' page Mod bg, and the column is the index divided by bg. With bg = 4, the sixth code
             ' on a page goes in row 1, column 1.
-            PrintY = CType(((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY, Single)
+            PrintY = ((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY
             PrintX = Int((ii - printStartIndex) / bg) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / bg) * QR_SendX
-
-            If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
 
             bc1.WriteBar(WindowsApplication.Main.listQR.Items(ii), PrintX, PrintY, QR_Width, QR_Height, e.Graphics)
 
@@ -65,13 +63,12 @@ Module print
         If WindowsApplication.Main.chkDrawTxt.Checked Then
             For ii = printStartIndex To printEndIndex - 1
                 If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
-                PrintY = CType(((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY, Single)
+                PrintY = ((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY
                 PrintX = Int((ii - printStartIndex) / bg) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / bg) * QR_SendX
-                If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
 
                 If WindowsApplication.Main.chkOP4.Checked Then
                     ' Lines under a code are spaced by the font size plus 2.
-                    SendText = CType(MyFont1.Size + 2.0F, Single)
+                    SendText = MyFont1.Size + 2.0F
 
                     If WindowsApplication.Main.rdEnter1.Checked Then
                         Dim EnterTxt As String = ""
@@ -84,7 +81,7 @@ Module print
 
 
                         EnterTxt = WindowsApplication.Main.listQR.Items.Item(ii)
-                        Sourcepoint2 = CType(Int(WindowsApplication.Main.txtEnterLen.Text), Integer)
+                        Sourcepoint2 = Int(WindowsApplication.Main.txtEnterLen.Text)
 
                         ' Line count is the length divided by the wrap length, rounded up. For a
                         ' 10-character text wrapped at 4, that gives 3 lines and a remainder of 2.
@@ -161,9 +158,8 @@ Module print
         Dim bg As Integer
         Dim pageCount As Integer
         AddHandler pd.PrintPage, AddressOf pd_PrintPage
-        pd.DefaultPageSettings.PaperSize = CType(WindowsApplication.Main.cmb_Psize.SelectedItem, System.Drawing.Printing.PaperSize)
+        pd.DefaultPageSettings.PaperSize = WindowsApplication.Main.cmb_Psize.SelectedItem
         pd.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(WindowsApplication.Main.txt_PRN_ML.Text, WindowsApplication.Main.txt_PRN_MR.Text, WindowsApplication.Main.txt_PRN_MT.Text, WindowsApplication.Main.txt_PRN_MB.Text)
-        pd.DefaultPageSettings.Landscape = Not pd.DefaultPageSettings.Landscape
 
         '設定とプリンタを参照
         '印刷方向を値としていれる
@@ -193,7 +189,7 @@ Module print
 
         ' Pages are rounded up so a partly filled last page still prints. For example, 25 codes at
         ' 12 per page give 3 pages.
-        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / CInt((Dervline * bg)))
+        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / (Dervline * bg))
 
         If e = "PRINT" Then
             Dim i As Integer
@@ -207,7 +203,7 @@ Module print
             For i = 0 To pageCount - 1
                 pd.Print()
                 'スタート
-                printStartIndex = printStartIndex + (CInt(Dervline) * CInt(bg))
+                printStartIndex = printStartIndex + Dervline * bg
 
             Next i
 
