@@ -280,25 +280,25 @@ Public Class Main
                     '折り返し仕様で表示
                     SendText = MyFont1.Size + 2
                     If rdEnter1.Checked Then
-                        Dim sBuff As String, sOut As String, ctrLoop As Integer, cntSt As Integer, intcntX As Integer
+                        Dim sBuff As String, sOut As String, ctrLoop As Integer, cntSt As Integer, modPoint As Integer
                         sBuff = ""
                         sOut = ""
                         ctrLoop = 0
                         cntSt = 0
-                        intcntX = 0
+                        modPoint = 0
                         sBuff = listQR.Items(i)
                         k = Int(txtEnterLen.Text)
                         ' Splits the caption into k-character lines. With 23 characters and k of
                         ' 10 this draws 3 lines of 10, 10 and 3 characters. An empty caption draws
                         ' no line.
                         ctrLoop = Math.Ceiling(Len(sBuff) / k)
-                        intcntX = Len(sBuff) Mod k
+                        modPoint = Len(sBuff) Mod k
                         For m = 0 To ctrLoop - 1
                             If m = ctrLoop - 1 Then
-                                If intcntX = 0 Then
+                                If modPoint = 0 Then
                                     sOut = sBuff.Substring(cntSt, k)
                                 Else
-                                    sOut = sBuff.Substring(cntSt, intcntX)
+                                    sOut = sBuff.Substring(cntSt, modPoint)
                                 End If
                             Else
                                 sOut = sBuff.Substring(cntSt, k)

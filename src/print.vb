@@ -3,11 +3,11 @@ Module print
 
         Dim MyPMarginX As Integer
         Dim MyMTop As Integer
-        Dim MyMg As Integer
+        Dim MyMRight As Integer
         Dim MyMbot As Integer
-        Dim DervLine As Integer
-        Dim bg As Integer
-        Dim x As Integer
+        Dim cntX As Integer
+        Dim cntY As Integer
+        Dim pageCount As Integer
         Dim i As Integer
         Dim ii As Integer
 
@@ -15,7 +15,7 @@ Module print
         ' already taken out of px and py.
         MyPMarginX = WindowsApplication.Main.txt_PRN_ML.Text
         MyMTop = WindowsApplication.Main.txt_PRN_MT.Text
-        MyMg = WindowsApplication.Main.txt_PRN_MR.Text
+        MyMRight = WindowsApplication.Main.txt_PRN_MR.Text
         MyMbot = WindowsApplication.Main.txt_PRN_MB.Text
 
         If WindowsApplication.Main.listQR.Items.Count = 0 Then
@@ -30,14 +30,14 @@ Module print
         Dim PrintY As Integer = 0
 
         'y方向のすう
-        DervLine = Int(px / (QR_Width + QR_SendX)) : bg = Int(py / (QR_Height + QR_SendY))
+        cntX = Int(px / (QR_Width + QR_SendX)) : cntY = Int(py / (QR_Height + QR_SendY))
 
         ' If not even one code fits across or down, nothing is drawn.
-        If DervLine < 1 Or bg < 1 Then
+        If cntX < 1 Or cntY < 1 Then
             Exit Sub
         End If
-        printCntPage = DervLine * bg
-        x = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / printCntPage)
+        printCntPage = cntX * cntY
+        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / printCntPage)
 
         printEndIndex = printStartIndex + printCntPage
 
@@ -48,10 +48,10 @@ Module print
             If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
 
             ' Codes fill down each column before moving right. The row is the index within the
-            ' page Mod bg, and the column is the index divided by bg. With bg = 4, the sixth code
-            ' on a page goes in row 1, column 1.
-            PrintY = ((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY
-            PrintX = Int((ii - printStartIndex) / bg) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / bg) * QR_SendX
+            ' page Mod cntY, and the column is the index divided by cntY. With cntY = 4, the
+            ' sixth code on a page goes in row 1, column 1.
+            PrintY = ((ii - printStartIndex) Mod cntY) * QR_Height + MyMTop + ((ii - printStartIndex) Mod cntY) * QR_SendY
+            PrintX = Int((ii - printStartIndex) / cntY) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / cntY) * QR_SendX
 
             bc1.WriteBar(WindowsApplication.Main.listQR.Items(ii), PrintX, PrintY, QR_Width, QR_Height, e.Graphics)
 
@@ -63,8 +63,8 @@ Module print
         If WindowsApplication.Main.chkDrawTxt.Checked Then
             For ii = printStartIndex To printEndIndex - 1
                 If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
-                PrintY = ((ii - printStartIndex) Mod bg) * QR_Height + MyMTop + ((ii - printStartIndex) Mod bg) * QR_SendY
-                PrintX = Int((ii - printStartIndex) / bg) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / bg) * QR_SendX
+                PrintY = ((ii - printStartIndex) Mod cntY) * QR_Height + MyMTop + ((ii - printStartIndex) Mod cntY) * QR_SendY
+                PrintX = Int((ii - printStartIndex) / cntY) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / cntY) * QR_SendX
 
                 If WindowsApplication.Main.chkOP4.Checked Then
                     ' Lines under a code are spaced by the font size plus 2.
@@ -74,36 +74,36 @@ Module print
                         Dim EnterTxt As String = ""
                         Dim EnterTxt2 As String = ""
 
-                        Dim Sourcepoint1 As Integer = 0
-                        Dim Sourcepoint2 As Integer
-                        Dim modLen As Integer = 0
+                        Dim ctrLoop As Integer = 0
+                        Dim wrapLen As Integer
+                        Dim cntSt As Integer = 0
                         Dim modPoint As Integer = 0
 
 
                         EnterTxt = WindowsApplication.Main.listQR.Items.Item(ii)
-                        Sourcepoint2 = Int(WindowsApplication.Main.txtEnterLen.Text)
+                        wrapLen = Int(WindowsApplication.Main.txtEnterLen.Text)
 
                         ' Line count is the length divided by the wrap length, rounded up. For a
                         ' 10-character text wrapped at 4, that gives 3 lines and a remainder of 2.
                         ' The last line then takes the remainder, or a full chunk when the
                         ' remainder is 0.
-                        Sourcepoint1 = Math.Ceiling(Len(EnterTxt) / Sourcepoint2)
-                        modPoint = Len(EnterTxt) Mod Sourcepoint2
+                        ctrLoop = Math.Ceiling(Len(EnterTxt) / wrapLen)
+                        modPoint = Len(EnterTxt) Mod wrapLen
 
-                        For i = 0 To Sourcepoint1 - 1
-                            If i = Sourcepoint1 - 1 Then
+                        For i = 0 To ctrLoop - 1
+                            If i = ctrLoop - 1 Then
 
                                 If modPoint = 0 Then
-                                    EnterTxt2 = EnterTxt.Substring(modLen, Sourcepoint2)
+                                    EnterTxt2 = EnterTxt.Substring(cntSt, wrapLen)
                                 Else
-                                    EnterTxt2 = EnterTxt.Substring(modLen, modPoint)
+                                    EnterTxt2 = EnterTxt.Substring(cntSt, modPoint)
                                 End If
 
                             Else
-                                EnterTxt2 = EnterTxt.Substring(modLen, Sourcepoint2)
+                                EnterTxt2 = EnterTxt.Substring(cntSt, wrapLen)
                             End If
                             e.Graphics.DrawString(EnterTxt2, MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY + (i * SendText))
-                            modLen = modLen + Sourcepoint2
+                            cntSt = cntSt + wrapLen
                         Next
 
                     ElseIf WindowsApplication.Main.rdEnter2.Checked Then
@@ -132,7 +132,7 @@ Module print
 
         End If
 
-        WindowsApplication.Main.txtPgae.Text = (printEndIndex / printCntPage) & "/" & x
+        WindowsApplication.Main.txtPgae.Text = (printEndIndex / printCntPage) & "/" & pageCount
 
         ' The back button is off on the first page.
         If printEndIndex / printCntPage = 1 Then
@@ -141,7 +141,7 @@ Module print
             WindowsApplication.Main.btnRetQR.Enabled = True
         End If
 
-        If printEndIndex / printCntPage = x Then
+        If printEndIndex / printCntPage = pageCount Then
             WindowsApplication.Main.btnNextQR.Enabled = False
         Else
             WindowsApplication.Main.btnNextQR.Enabled = True
@@ -149,13 +149,13 @@ Module print
 
     End Sub
 
-    Public Sub Print_Go(ByVal e As String)
+    Public Sub Print_Go(ByVal mode As String)
 
         ' px, py and printStartIndex are shared with pd_PrintPage and must be set before any print
         ' or preview starts.
         Dim pd As New Printing.PrintDocument
-        Dim Dervline As Integer
-        Dim bg As Integer
+        Dim cntX As Integer
+        Dim cntY As Integer
         Dim pageCount As Integer
         AddHandler pd.PrintPage, AddressOf pd_PrintPage
         pd.DefaultPageSettings.PaperSize = WindowsApplication.Main.cmb_Psize.SelectedItem
@@ -182,16 +182,16 @@ Module print
             px = pd.DefaultPageSettings.PaperSize.Height - pd.DefaultPageSettings.Margins.Left - pd.DefaultPageSettings.Margins.Right + QR_SendX
         End If
         'x方向のすう
-        Dervline = Int(px / (QR_Width + QR_SendX)) : bg = Int(py / (QR_Height + QR_SendY))
-        If Dervline < 1 Or bg < 1 Then
+        cntX = Int(px / (QR_Width + QR_SendX)) : cntY = Int(py / (QR_Height + QR_SendY))
+        If cntX < 1 Or cntY < 1 Then
             Exit Sub
         End If
 
         ' Pages are rounded up so a partly filled last page still prints. For example, 25 codes at
         ' 12 per page give 3 pages.
-        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / (Dervline * bg))
+        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / (cntX * cntY))
 
-        If e = "PRINT" Then
+        If mode = "PRINT" Then
             Dim i As Integer
             'キュー印刷
 
@@ -203,11 +203,11 @@ Module print
             For i = 0 To pageCount - 1
                 pd.Print()
                 'スタート
-                printStartIndex = printStartIndex + Dervline * bg
+                printStartIndex = printStartIndex + cntX * cntY
 
             Next i
 
-        ElseIf e = "PREVIEW" Then
+        ElseIf mode = "PREVIEW" Then
             Dim pp As System.Windows.Forms.PrintPreviewDialog
 
             'プレビュー
