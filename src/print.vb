@@ -13,16 +13,16 @@ Module print
 
         ' Only the left and top margins position the codes. The right and bottom margins are
         ' already taken out of px and py.
-        MyPMarginX = WindowsApplication.Main.txt_PRN_ML.Text
-        MyMTop = WindowsApplication.Main.txt_PRN_MT.Text
-        MyMRight = WindowsApplication.Main.txt_PRN_MR.Text
-        MyMbot = WindowsApplication.Main.txt_PRN_MB.Text
+        MyPMarginX = Main.txt_PRN_ML.Text
+        MyMTop = Main.txt_PRN_MT.Text
+        MyMRight = Main.txt_PRN_MR.Text
+        MyMbot = Main.txt_PRN_MB.Text
 
-        If WindowsApplication.Main.listQR.Items.Count = 0 Then
+        If Main.listQR.Items.Count = 0 Then
             Exit Sub
         End If
 
-        If StartIndex >= WindowsApplication.Main.listQR.Items.Count Then
+        If StartIndex >= Main.listQR.Items.Count Then
             Exit Sub
         End If
 
@@ -37,7 +37,7 @@ Module print
             Exit Sub
         End If
         printCntPage = cntX * cntY
-        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / printCntPage)
+        pageCount = Math.Ceiling(Main.listQR.Items.Count / printCntPage)
 
         printEndIndex = printStartIndex + printCntPage
 
@@ -45,7 +45,7 @@ Module print
         For ii = printStartIndex To printEndIndex - 1
 
             ' The last page may be partly filled, so drawing stops at the end of the list.
-            If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
+            If ii = Main.listQR.Items.Count Then Exit For
 
             ' Codes fill down each column before moving right. The row is the index within the
             ' page Mod cntY, and the column is the index divided by cntY. With cntY = 4, the
@@ -53,24 +53,24 @@ Module print
             PrintY = ((ii - printStartIndex) Mod cntY) * QR_Height + MyMTop + ((ii - printStartIndex) Mod cntY) * QR_SendY
             PrintX = Int((ii - printStartIndex) / cntY) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / cntY) * QR_SendX
 
-            bc1.WriteBar(WindowsApplication.Main.listQR.Items(ii), PrintX, PrintY, QR_Width, QR_Height, e.Graphics)
+            bc1.WriteBar(Main.listQR.Items(ii), PrintX, PrintY, QR_Width, QR_Height, e.Graphics)
 
         Next
 
         'QRCODE
         '文字
 
-        If WindowsApplication.Main.chkDrawTxt.Checked Then
+        If Main.chkDrawTxt.Checked Then
             For ii = printStartIndex To printEndIndex - 1
-                If ii = WindowsApplication.Main.listQR.Items.Count Then Exit For
+                If ii = Main.listQR.Items.Count Then Exit For
                 PrintY = ((ii - printStartIndex) Mod cntY) * QR_Height + MyMTop + ((ii - printStartIndex) Mod cntY) * QR_SendY
                 PrintX = Int((ii - printStartIndex) / cntY) * QR_Width + MyPMarginX + Int((ii - printStartIndex) / cntY) * QR_SendX
 
-                If WindowsApplication.Main.chkOP4.Checked Then
+                If Main.chkOP4.Checked Then
                     ' Lines under a code are spaced by the font size plus 2.
                     SendText = MyFont1.Size + 2.0F
 
-                    If WindowsApplication.Main.rdEnter1.Checked Then
+                    If Main.rdEnter1.Checked Then
                         Dim EnterTxt As String = ""
                         Dim EnterTxt2 As String = ""
 
@@ -80,8 +80,8 @@ Module print
                         Dim modPoint As Integer = 0
 
 
-                        EnterTxt = WindowsApplication.Main.listQR.Items.Item(ii)
-                        wrapLen = Int(WindowsApplication.Main.txtEnterLen.Text)
+                        EnterTxt = Main.listQR.Items.Item(ii)
+                        wrapLen = Int(Main.txtEnterLen.Text)
 
                         ' Line count is the length divided by the wrap length, rounded up. For a
                         ' 10-character text wrapped at 4, that gives 3 lines and a remainder of 2.
@@ -106,13 +106,13 @@ Module print
                             cntSt = cntSt + wrapLen
                         Next
 
-                    ElseIf WindowsApplication.Main.rdEnter2.Checked Then
+                    ElseIf Main.rdEnter2.Checked Then
 
                         Dim EnterTxt As String = ""
                         Dim EnterTxt2() As String
 
                         ' Each piece between separators is drawn on its own line.
-                        EnterTxt2 = Split(WindowsApplication.Main.listQR.Items.Item(ii), WindowsApplication.Main.txtEnterFont.Text)
+                        EnterTxt2 = Split(Main.listQR.Items.Item(ii), Main.txtEnterFont.Text)
                         For i = 0 To UBound(EnterTxt2, 1)
                             EnterTxt = EnterTxt2(i)
                             e.Graphics.DrawString(EnterTxt, MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY + (i * SendText))
@@ -125,26 +125,26 @@ Module print
 
 
                     ' Without wrapping, the whole text goes on one line and can run past the cell.
-                    e.Graphics.DrawString(WindowsApplication.Main.listQR.Items(ii), MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY)
+                    e.Graphics.DrawString(Main.listQR.Items(ii), MyFont1, Brushes.Black, PrintX + PosTxtX, PrintY + QR_Height + PosTxtY)
 
                 End If
             Next
 
         End If
 
-        WindowsApplication.Main.txtPgae.Text = (printEndIndex / printCntPage) & "/" & pageCount
+        Main.txtPgae.Text = (printEndIndex / printCntPage) & "/" & pageCount
 
         ' The back button is off on the first page.
         If printEndIndex / printCntPage = 1 Then
-            WindowsApplication.Main.btnRetQR.Enabled = False
+            Main.btnRetQR.Enabled = False
         Else
-            WindowsApplication.Main.btnRetQR.Enabled = True
+            Main.btnRetQR.Enabled = True
         End If
 
         If printEndIndex / printCntPage = pageCount Then
-            WindowsApplication.Main.btnNextQR.Enabled = False
+            Main.btnNextQR.Enabled = False
         Else
-            WindowsApplication.Main.btnNextQR.Enabled = True
+            Main.btnNextQR.Enabled = True
         End If
 
     End Sub
@@ -158,12 +158,12 @@ Module print
         Dim cntY As Integer
         Dim pageCount As Integer
         AddHandler pd.PrintPage, AddressOf pd_PrintPage
-        pd.DefaultPageSettings.PaperSize = WindowsApplication.Main.cmb_Psize.SelectedItem
-        pd.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(WindowsApplication.Main.txt_PRN_ML.Text, WindowsApplication.Main.txt_PRN_MR.Text, WindowsApplication.Main.txt_PRN_MT.Text, WindowsApplication.Main.txt_PRN_MB.Text)
+        pd.DefaultPageSettings.PaperSize = Main.cmb_Psize.SelectedItem
+        pd.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(Main.txt_PRN_ML.Text, Main.txt_PRN_MR.Text, Main.txt_PRN_MT.Text, Main.txt_PRN_MB.Text)
 
         '設定とプリンタを参照
         '印刷方向を値としていれる
-        If WindowsApplication.Main.op_PRN_Ptate.Checked Then
+        If Main.op_PRN_Ptate.Checked Then
             pd.DefaultPageSettings.Landscape = False
         Else
             pd.DefaultPageSettings.Landscape = True
@@ -189,7 +189,7 @@ Module print
 
         ' Pages are rounded up so a partly filled last page still prints. For example, 25 codes at
         ' 12 per page give 3 pages.
-        pageCount = Math.Ceiling(WindowsApplication.Main.listQR.Items.Count / (cntX * cntY))
+        pageCount = Math.Ceiling(Main.listQR.Items.Count / (cntX * cntY))
 
         If mode = "PRINT" Then
             Dim i As Integer
