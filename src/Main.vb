@@ -118,7 +118,7 @@ Public Class Main
         End If
     End Sub
 
-    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtQR.KeyDown
+    Private Sub txtQR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtQR.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Enter Then
             Call QRAdd()
         End If
@@ -339,7 +339,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNextQR.Click, btnRetQR.Click
+    Private Sub btnNextQR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNextQR.Click, btnRetQR.Click
 
         If sender Is btnNextQR Then
             ' There is no upper clamp here; paint draws nothing once StartIndex passes the last
@@ -471,7 +471,7 @@ Public Class Main
 
 	End Sub
 
-	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintClose.Click, btnPreview.Click, btnPrint.Click
+	Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintClose.Click, btnPreview.Click, btnPrint.Click
 
 		If sender Is btnPrint Then
 			Call Print_Go("PRINT")
@@ -483,7 +483,7 @@ Public Class Main
 
 	End Sub
 
-	Private Sub cmb_Psize_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Psize.Click
+	Private Sub cmb_Psize_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Psize.Click
 		cmb_Psize.Items.Clear()
 		Dim objPrint As System.Drawing.Printing.PrintDocument
 		objPrint = New System.Drawing.Printing.PrintDocument
