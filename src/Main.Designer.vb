@@ -42,7 +42,7 @@ Partial Class Main
         Me.btnOp1Save = New System.Windows.Forms.Button
         Me.btnOP1open = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.txtPgae = New System.Windows.Forms.TextBox
+        Me.txtPage = New System.Windows.Forms.TextBox
         Me.btnRetQR = New System.Windows.Forms.Button
         Me.btnNextQR = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
@@ -380,7 +380,7 @@ Partial Class Main
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.txtPgae)
+        Me.GroupBox1.Controls.Add(Me.txtPage)
         Me.GroupBox1.Controls.Add(Me.btnRetQR)
         Me.GroupBox1.Controls.Add(Me.btnNextQR)
         Me.GroupBox1.Controls.Add(Me.Button1)
@@ -392,14 +392,14 @@ Partial Class Main
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "描写の操作"
         '
-        'txtPgae
+        'txtPage
         '
-        Me.txtPgae.Font = New System.Drawing.Font("ＭＳ ゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtPgae.Location = New System.Drawing.Point(185, 18)
-        Me.txtPgae.Name = "txtPgae"
-        Me.txtPgae.Size = New System.Drawing.Size(105, 26)
-        Me.txtPgae.TabIndex = 11
-        Me.txtPgae.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.txtPage.Font = New System.Drawing.Font("ＭＳ ゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtPage.Location = New System.Drawing.Point(185, 18)
+        Me.txtPage.Name = "txtPage"
+        Me.txtPage.Size = New System.Drawing.Size(105, 26)
+        Me.txtPage.TabIndex = 11
+        Me.txtPage.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'btnRetQR
         '
@@ -1375,7 +1375,7 @@ Partial Class Main
     Friend WithEvents rdTxtX As System.Windows.Forms.RadioButton
     Friend WithEvents rdMGRL As System.Windows.Forms.RadioButton
     Friend WithEvents trOP As System.Windows.Forms.TrackBar
-    Friend WithEvents txtPgae As System.Windows.Forms.TextBox
+    Friend WithEvents txtPage As System.Windows.Forms.TextBox
     Friend WithEvents grp_Prin As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents cmb_Psize As System.Windows.Forms.ComboBox

@@ -325,7 +325,7 @@ Public Class Main
 
         ' The page number is whole only while StartIndex is a multiple of cntDraw, which is why
         ' every layout change resets StartIndex to 0.
-        txtPgae.Text = EndIndex / cntDraw & "/" & PageCount
+        txtPage.Text = EndIndex / cntDraw & "/" & PageCount
         If EndIndex / cntDraw = 1 Then
             btnRetQR.Enabled = False
         Else

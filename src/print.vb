@@ -132,7 +132,7 @@ Module print
 
         End If
 
-        Main.txtPgae.Text = (printEndIndex / printCntPage) & "/" & pageCount
+        Main.txtPage.Text = (printEndIndex / printCntPage) & "/" & pageCount
 
         ' The back button is off on the first page.
         If printEndIndex / printCntPage = 1 Then

@@ -64,19 +64,19 @@ Public Class PreviewTests
         Dim perPage = cntDraw
         Fill(f, Enumerable.Range(0, 2 * perPage + 1).Select(Function(i) "item" & i).ToArray())
         f.Button1.PerformClick()
-        Assert.Equal("1/3", f.txtPgae.Text)
+        Assert.Equal("1/3", f.txtPage.Text)
         Assert.False(f.btnRetQR.Enabled)
         f.btnNextQR.PerformClick()
-        Assert.Equal("2/3", f.txtPgae.Text)
+        Assert.Equal("2/3", f.txtPage.Text)
         Assert.Equal("item" & perPage, Decode(Picture(f), Cell(0, 0)))
         f.btnNextQR.PerformClick()
-        Assert.Equal("3/3", f.txtPgae.Text)
+        Assert.Equal("3/3", f.txtPage.Text)
         Assert.False(f.btnNextQR.Enabled)
         f.btnRetQR.PerformClick()
-        Assert.Equal("2/3", f.txtPgae.Text)
+        Assert.Equal("2/3", f.txtPage.Text)
         Assert.True(f.btnNextQR.Enabled And f.btnRetQR.Enabled)
         f.Button1.PerformClick()
-        Assert.Equal("1/3", f.txtPgae.Text)
+        Assert.Equal("1/3", f.txtPage.Text)
     End Sub
 
 End Class

@@ -68,7 +68,7 @@ Public Class PrintTests
         Threading.Thread.Sleep(1000)
         Assert.Equal(2, jobs.Length)
         ' The page box shows the last page printed; the screen keeps its own page size.
-        Assert.Equal("2/2", f.txtPgae.Text)
+        Assert.Equal("2/2", f.txtPage.Text)
         Assert.False(f.btnNextQR.Enabled)
         Assert.Equal(perScreen, cntDraw)
 
